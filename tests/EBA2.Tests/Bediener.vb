@@ -9,8 +9,13 @@ Imports Microsoft.VisualBasic.ApplicationServices
 ''' caption and text of every dialog it answered.
 ''' </summary>
 Friend Module Bediener
-    Private ReadOnly antworten As New Queue(Of String)
-    Public ReadOnly Gesehen As New List(Of String)
+    Public Const DemoHinweis As String = "EBA 2 - Demo: EBA 2 wurde nicht freigeschaltet. Diese Funktion ist nur in der Vollversion anwendbar."
+    Public Const DemoStart As String = "EBA 2 - Freischaltung: EBA 2 wurde nicht freigeschaltet. Se nutzen jetzt die Demoversion."
+    Private ReadOnly antworten As New Queue(Of Object)
+    Private wartet As Integer
+    Private ReadOnly Gesehen As New List(Of String)
+    ''' <summary>The dialogs that the last start answered.</summary>
+    Public StartDialoge As List(Of String)
     Private WithEvents uhr As Timer
 
     Public ReadOnly Property Formulare As Global.EBA_2.My.MyProject.MyForms
@@ -19,8 +24,11 @@ Friend Module Bediener
         End Get
     End Property
 
-    ''' <summary>Queues the buttons to press, one for each dialog that opens next.</summary>
-    Public Sub Antworte(ByVal ParamArray knöpfe() As String)
+    ''' <summary>
+    ''' Queues the buttons to press, one for each dialog that opens next; a step that is an
+    ''' Action(Of Form) fills in the open dialog instead (a file name, a code).
+    ''' </summary>
+    Public Sub Antworte(ByVal ParamArray knöpfe() As Object)
         For Each k In knöpfe
             antworten.Enqueue(k)
         Next
@@ -31,19 +39,34 @@ Friend Module Bediener
     End Sub
 
     Private Sub uhr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles uhr.Tick
-        If antworten.Count = 0 Then Return
-        For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso f.Visible Then
-                Dim knopf As Button = Suche(f, antworten.Peek())
-                If knopf Is Nothing Then Continue For
-                antworten.Dequeue()
-                Dim feld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                Gesehen.Add(f.Text & ": " & If(feld Is Nothing, "", CStr(feld.GetValue(f))))
-                ' Pressed after this tick returns, so a dialog that the press opens is answered too.
-                f.BeginInvoke(New MethodInvoker(AddressOf knopf.PerformClick))
-                Return
-            End If
+        Dim offen = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+        If offen.Count = 0 Then
+            wartet = 0
+            Return
+        End If
+        wartet += 1
+        If antworten.Count > 0 AndAlso TypeOf antworten.Peek() Is Action(Of Form) Then
+            wartet = 0
+            CType(antworten.Dequeue(), Action(Of Form)).Invoke(offen.Last())
+            Return
+        End If
+        For Each f In offen
+            Dim knopf As Button = If(antworten.Count = 0, Nothing, Suche(f, antworten.Peek()))
+            If knopf Is Nothing Then Continue For
+            antworten.Dequeue()
+            wartet = 0
+            Dim feld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Gesehen.Add(f.Text & ": " & If(feld Is Nothing, "", CStr(feld.GetValue(f))))
+            ' Pressed after this tick returns, so a dialog that the press opens is answered too.
+            f.BeginInvoke(New MethodInvoker(AddressOf knopf.PerformClick))
+            Return
         Next
+        ' A dialog that no step answers is closed after two seconds, so no test hangs.
+        If wartet > 100 Then
+            wartet = 0
+            Gesehen.Add("unerwartet: " & offen.Last().Text)
+            offen.Last().Close()
+        End If
     End Sub
 
     Private Function Suche(ByVal c As Control, ByVal text As String) As Button
@@ -66,7 +89,7 @@ Friend Module Bediener
     ''' Drops every form of the last run, then lets My.Application create its main form, passing
     ''' the activation dialog with "Demo-Version" and the start choice with the given button.
     ''' </summary>
-    Public Function Starte(Optional ByVal wahl As String = "Eine neue EBA 2 Datei anlegen") As Form
+    Public Function Starte(ByVal ParamArray schritte() As Object) As Form1
         Formulare.Form1 = Nothing
         Formulare.freischaltung = Nothing
         Formulare.was_tun = Nothing
@@ -75,11 +98,26 @@ Friend Module Bediener
         Formulare.Info = Nothing
         Formulare.Handanweisung = Nothing
         antworten.Clear()
-        Antworte("Demo-Version", "OK", wahl)
+        Gesehen.Clear()
+        If schritte.Length = 0 Then schritte = {"Demo-Version", "OK", "Eine neue EBA 2 Datei anlegen"}
+        Antworte(schritte)
         Dim app = Global.EBA_2.My.MyProject.Application
         Dim t = GetType(WindowsFormsApplicationBase)
         t.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Gesehen.Clear()
+        StartDialoge = Dialoge()
         Return t.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app)
+    End Function
+
+    ''' <summary>Turns the mouse wheel over the form; a negative delta turns it towards the user.</summary>
+    Public Sub Rad(ByVal f As Form, ByVal delta As Integer)
+        GetType(Control).GetMethod("OnMouseWheel", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, delta)})
+    End Sub
+
+    Public Function Eintrag(ByVal i As Integer) As Object
+        Return Formulare.Tabelle.ListBox1.Items(i)
+    End Function
+
+    Public Function Balken(ByVal i As Integer) As Label
+        Return Formulare.Auswertung.bew_felder(i)
     End Function
 End Module
