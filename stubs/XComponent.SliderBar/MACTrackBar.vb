@@ -54,8 +54,8 @@ Namespace XComponent.SliderBar
 
         ''' <summary>
         ''' A change of the range moves the value into it without raising ValueChanged, as the
-        ''' standard TrackBar does. A value set by code outside Minimum..Maximum is kept as it is; only the user's moves
-        ''' and the tracker's position stay inside the range.
+        ''' standard TrackBar does. A value set by code outside Minimum..Maximum is kept as it is;
+        ''' only the user's moves and the tracker's position stay inside the range.
         ''' </summary>
         Public Property Value As Integer
             Get
