@@ -514,6 +514,7 @@ Partial Public Class Form1
             Case Else
                 start_ansicht()
         End Select
+        stapel_ordnen()
 
 
     End Sub
@@ -827,7 +828,20 @@ Partial Public Class Form1
         ' Button2 at (550, 330) lies inside kasten's area on this page (x 67 to 800, y 208 to
         ' 465), so it is brought to the front.
         Button2.BringToFront()
+        stapel_ordnen()
 
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono's X11 driver the drawing order of the controls drifts from their order in
+    ''' Controls once hidden controls are shown again, so kasten and the white boxes cover the page
+    ''' texts. Bringing each control to the front, from the back-most on, draws them in their order
+    ''' again and leaves that order as it was.
+    ''' </summary>
+    Private Sub stapel_ordnen()
+        For i = 1 To Controls.Count
+            Controls(Controls.Count - 1).BringToFront()
+        Next
     End Sub
 
 
