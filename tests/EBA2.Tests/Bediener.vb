@@ -86,8 +86,8 @@ Friend Module Bediener
     End Function
 
     ''' <summary>
-    ''' Drops every form of the last run, then lets My.Application create its main form, passing
-    ''' the activation dialog with "Demo-Version" and the start choice with the given button.
+    ''' Drops every form of the last run, then lets My.Application create its main form, answering
+    ''' its dialogs with the given steps; without steps: "Demo-Version", its notice, and a new file.
     ''' </summary>
     Public Function Starte(ByVal ParamArray schritte() As Object) As Form1
         Formulare.Form1 = Nothing
