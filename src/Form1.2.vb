@@ -551,11 +551,12 @@ Partial Public Class Form1
 
     Sub auswertung_farbe()
         ' The thresholds are checked in rising order so that the highest one that matches is
-        ' applied last. 40 ends as Gold and 70 ends as Red. A value of 10 or less leaves the
-        ' previous colour in place.
+        ' applied last. 40 ends as Gold and 70 ends as Red. A value of 10 or less clears the
+        ' colour, and is green once the page has been seen.
         If seite <> 24 Then
+            If anzeige_value <= 10 Then Auswertung.bew_felder(seite).BackColor = Color.Transparent
             ' Grün
-            If anzeige_value > 10 Then Auswertung.bew_felder(seite).BackColor = Color.Green
+            If anzeige_value > 10 Or seite_gesehen(seite) Then Auswertung.bew_felder(seite).BackColor = Color.Green
             ' gelb
             If anzeige_value > 35 Then Auswertung.bew_felder(seite).BackColor = Color.Gold
             ' rot

@@ -133,6 +133,8 @@ Public Class Auftraege
         f.eingabe_firma.Text = "Muster GmbH"
         f.Button2.PerformClick()
         f.MacTrackBar1.Value = 80
+        f.AnforderungenToolStripMenuItem.PerformClick()
+        f.MacTrackBar1.Value = 20
         f.WeitereBelastungsfaktorenToolStripMenuItem1.PerformClick()
         f.RadioButton11.Checked = True
         Antworte("OK")
@@ -142,6 +144,10 @@ Public Class Auftraege
         Assert.That(f.RadioButton11.Checked, [Is].False)
         Assert.That(Balken(24).BackColor, [Is].EqualTo(Color.Transparent))
         Assert.That({Eintrag(1), Eintrag(5), Eintrag(17), Eintrag(24)}, [Is].EqualTo({0, 90, 50, 0}))
+        ' The evaluation shows the reversed item 8, back at its start, without its earlier red.
+        f.AuswertungToolStripMenuItem.PerformClick()
+        Assert.That(Balken(8).Width, [Is].EqualTo(13))
+        Assert.That(Balken(8).BackColor, [Is].EqualTo(Color.Transparent))
     End Sub
 
     <Test>

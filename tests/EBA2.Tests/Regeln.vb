@@ -27,7 +27,7 @@ Public Class Regeln
     End Sub
 
     <Test>
-    Public Sub Regel_Farbschwellen_GruenGelbRotUndBis10Unveraendert()
+    Public Sub Regel_Farbschwellen_GruenGelbRotUndBis10GruenNachBesuch()
         Dim f = Starte()
         f.Button2.PerformClick()
         Dim farben As New List(Of Color)
@@ -35,7 +35,8 @@ Public Class Regeln
             f.MacTrackBar1.Value = wert
             farben.Add(Balken(1).BackColor)
         Next
-        Assert.That(farben, [Is].EqualTo({Color.Green, Color.Green, Color.Gold, Color.Gold, Color.Red, Color.Red}))
+        ' Back down to 10 on a page that has been seen, the bar is green again, not the red of 66.
+        Assert.That(farben, [Is].EqualTo({Color.Green, Color.Green, Color.Gold, Color.Gold, Color.Red, Color.Green}))
     End Sub
 
     <Test>
