@@ -321,10 +321,9 @@ Partial Public Class Form1
             If i = 5 Then
                 umg_bel_besch_feld(i).Width = 626
                 ' Field 5 spans y 385 to 530. Fields 6 and 7 (y 450 and 489) and example fields 5
-                ' to 7 (y 427 to 505) lie inside it, so it is sent to the back to keep them
-                ' visible.
+                ' to 7 (y 427 to 505) lie inside it, so it is sent to the back after the loop has
+                ' added them all, to keep them visible.
                 umg_bel_besch_feld(i).Height = 145
-                umg_bel_besch_feld(i).SendToBack()
             End If
 
             'Sonderfall Felder 6 und 7
@@ -341,6 +340,7 @@ Partial Public Class Form1
             'Feld anzeigen
             Me.Controls.Add(umg_bel_besch_feld(i))
         Next
+        umg_bel_besch_feld(5).SendToBack()
 
         'Bewertungsdaten initialisieren
         seite = 0
