@@ -307,23 +307,23 @@ Partial Public Class Form1
             .Filter = "eba (*.eba)|*.eba|All files (*.*)|*.*"
             .FilterIndex = 1
             .Title = "Datei öffnen"
-            ' A name that does not exist passes the dialog; the table is then cleared and nothing
+            ' A name that does not exist passes the dialog; the table is then kept and nothing
             ' is read in.
             .CheckFileExists = False
         End With
-        'setzt alle seiten auf gesehen, damit nach Laden der Sliderbar so bewegt wird, dass im Hintergrund die Bewertungsvariablen-array gefüllt werden
         Dim zeile As Integer
-        ' Covers indexes 0 to 24, so seite_gesehen must hold at least 25 entries.
-        For zeile = 0 To 24
-            seite_gesehen(zeile) = True
-        Next
         If op.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' The file replaces the whole table; nothing from the previous assessment is merged.
-            Tabelle.ListBox1.Items.Clear()
+            'setzt alle seiten auf gesehen, damit nach Laden der Sliderbar so bewegt wird, dass im Hintergrund die Bewertungsvariablen-array gefüllt werden
+            ' Covers indexes 0 to 24, so seite_gesehen must hold at least 25 entries.
+            For zeile = 0 To 24
+                seite_gesehen(zeile) = True
+            Next
 
             Dim checker As New FileInfo(op.FileName)
 
             If checker.Exists Then
+                ' The file replaces the whole table; nothing from the previous assessment is merged.
+                Tabelle.ListBox1.Items.Clear()
                 Dim leser As New StreamReader(op.FileName)
                 Dim inhalt As String
 
@@ -339,6 +339,10 @@ Partial Public Class Form1
 
                 End While
                 leser.Close()
+                ' A shorter file is filled up with 0 to the 39 items that the table always holds.
+                While Tabelle.ListBox1.Items.Count < 39
+                    Tabelle.ListBox1.Items.Add(0)
+                End While
             End If
 
 
