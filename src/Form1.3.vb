@@ -217,15 +217,15 @@ Partial Public Class Form1
                         Dim path As String = System.IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, st.FileName)
 
 
-                        Dim schreiber As New StreamWriter(path)
-                        Dim zeile As Int16
-                        ' One line is written per table item, in list order. Open reads them back
-                        ' by position (24 to 31 for the radio rows, 33 to 37 for the header
-                        ' fields), so this order is the file format.
-                        For zeile = 0 To Tabelle.ListBox1.Items.Count - 1
-                            schreiber.WriteLine(Tabelle.ListBox1.Items(zeile))
-                        Next
-                        schreiber.Close()
+                        Using schreiber As New StreamWriter(path)
+                            Dim zeile As Int16
+                            ' One line is written per table item, in list order. Open reads them
+                            ' back by position (24 to 31 for the radio rows, 33 to 37 for the header
+                            ' fields), so this order is the file format.
+                            For zeile = 0 To Tabelle.ListBox1.Items.Count - 1
+                                schreiber.WriteLine(Tabelle.ListBox1.Items(zeile))
+                            Next
+                        End Using
                     Catch ex As Exception
                         Throw ex
                     End Try
@@ -269,12 +269,12 @@ Partial Public Class Form1
 
                 Dim path As String = System.IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, st.FileName)
 
-                Dim schreiber As New StreamWriter(path)
-                Dim zeile As Int16
-                For zeile = 0 To Tabelle.ListBox1.Items.Count - 1
-                    schreiber.WriteLine(Tabelle.ListBox1.Items(zeile))
-                Next
-                schreiber.Close()
+                Using schreiber As New StreamWriter(path)
+                    Dim zeile As Int16
+                    For zeile = 0 To Tabelle.ListBox1.Items.Count - 1
+                        schreiber.WriteLine(Tabelle.ListBox1.Items(zeile))
+                    Next
+                End Using
             Catch ex As Exception
                 Throw ex
             End Try

@@ -82,14 +82,14 @@ Partial Public Class Form1
                             Dim strumpf_2 As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, sf_beenden.FileName)
 
                             'gesamtdatei wird erzeugt
-                            Dim sw_5 As New IO.StreamWriter(strumpf_2)
-                            Dim i As Int16
-                            ' Each ListBox item becomes one line, in index order, so the line
-                            ' number in the file is the item's index.
-                            For i = 0 To Tabelle.ListBox1.Items.Count - 1
-                                sw_5.WriteLine(Tabelle.ListBox1.Items.Item(i))
-                            Next
-                            sw_5.Close()
+                            Using sw_5 As New IO.StreamWriter(strumpf_2)
+                                Dim i As Int16
+                                ' Each ListBox item becomes one line, in index order, so the line
+                                ' number in the file is the item's index.
+                                For i = 0 To Tabelle.ListBox1.Items.Count - 1
+                                    sw_5.WriteLine(Tabelle.ListBox1.Items.Item(i))
+                                Next
+                            End Using
                         Catch ex As Exception
                             ' Rethrowing means a failed write ends the handler before the dialog
                             ' is disposed.
