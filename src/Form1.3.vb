@@ -731,6 +731,7 @@ Partial Public Class Form1
         w = Auswertung.Width
         h = Auswertung.Height
 
+        If Not screenshot Is Nothing Then screenshot.Dispose()
         screenshot = New Bitmap(w, h)
 
         Auswertung.DrawToBitmap(screenshot, Rectangle.FromLTRB(0, 0, w, h))
