@@ -302,7 +302,7 @@ Partial Public Class Form1
         beisp_mitte.Location = New Point(300, 445)
         beisp_mitte.Text = "Programmierung von Software nach bestimmten Vorgaben."
         oder_mitte.Text = ""
-        anker_mitte_2.Text = "."
+        anker_mitte_2.Text = ""
         bsp_mitte_2.Text = ""
         beisp_mitte_2.Text = ""
 
