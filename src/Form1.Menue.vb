@@ -742,11 +742,11 @@ Partial Public Class Form1
         ' Only used when the chosen printer prints to a file.
         PrintDocument1.PrinterSettings.PrintFileName = "Auswertung"
 
-        Dim blub As New PrintDialog()
+        Dim druckdialog As New PrintDialog()
 
         ' vbOK and DialogResult.OK share the value 1.
-        If blub.ShowDialog() = vbOK Then
-            PrintDocument1.PrinterSettings = blub.PrinterSettings
+        If druckdialog.ShowDialog() = vbOK Then
+            PrintDocument1.PrinterSettings = druckdialog.PrinterSettings
             PrintDocument1.Print()
         End If
         Auswertung.Hide()

@@ -79,15 +79,15 @@ Partial Public Class Form1
                             ' SaveFileDialog.FileName is a full path, and Path.Combine returns a
                             ' rooted second argument unchanged, so the file goes where the user
                             ' chose rather than into MyDocuments.
-                            Dim strumpf_2 As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, sf_beenden.FileName)
+                            Dim path As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, sf_beenden.FileName)
 
                             'gesamtdatei wird erzeugt
-                            Using sw_5 As New IO.StreamWriter(strumpf_2)
+                            Using schreiber As New IO.StreamWriter(path)
                                 Dim i As Int16
                                 ' Each ListBox item becomes one line, in index order, so the line
                                 ' number in the file is the item's index.
                                 For i = 0 To Tabelle.ListBox1.Items.Count - 1
-                                    sw_5.WriteLine(Tabelle.ListBox1.Items.Item(i))
+                                    schreiber.WriteLine(Tabelle.ListBox1.Items.Item(i))
                                 Next
                             End Using
                         Catch ex As Exception
@@ -359,10 +359,10 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' This handles DropDownOpened, not Click, so it runs as soon as the menu opens. It acts only
-    ''' in the closed state and sets schliessen back to 0, so a new rating starts once per discard.
+    ''' Runs as soon as the menu opens. It acts only in the closed state and sets schliessen back
+    ''' to 0, so a new rating starts once per discard.
     ''' </summary>
-    Private Sub KategorienToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KategorienToolStripMenuItem.DropDownOpened
+    Private Sub KategorienToolStripMenuItem_DropDownOpened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KategorienToolStripMenuItem.DropDownOpened
         If was_tun.schliessen = 1 Then
             If was_tun.schliessen = 1 Then
 
