@@ -73,14 +73,6 @@ Public Class Auswertung
 
         ' Slot 0 gets a placeholder label, so bew_felder(0) is never Nothing.
         bew_felder(0) = füller1
-        bew_felder(0) = füller1
-        bew_felder(0) = füller1
-        bew_felder(0) = füller1
-        bew_felder(0) = füller1
-        bew_felder(0) = füller1
-        bew_felder(0) = füller1
-        bew_felder(0) = füller1
-        bew_felder(0) = füller1
 
 
         ' Large layout. Each group has its own panel, so row numbering restarts at every group
@@ -89,7 +81,6 @@ Public Class Auswertung
             Dim labeli As Integer = 1
             Dim offset As Integer = 0 'offset
             Dim i As Integer = 1
-            Dim connectedi As Integer
 
             For i = 1 To 35
                 Dim abschnitt_nummer As Integer = 0 'Abschnitte nummerieren
@@ -138,7 +129,6 @@ Public Class Auswertung
             'Labeli sorgt für Aufteilung der Label pro Zeile, i geht alle Abschnitte duch
             'Offset sorgt dafür, dass alle Elemente ins Panel passen, auch die Haupt-Label
             labeli = 1
-            connectedi = 1
 
             For i = 1 To 35
                 offset = 0
@@ -264,7 +254,6 @@ Public Class Auswertung
             Dim labeli As Integer = 1
             Dim offset As Integer = 0 'offset
             Dim i As Integer = 1
-            Dim connectedi As Integer
 
             For i = 1 To 35
                 Dim abschnitt_nummer As Integer = 0 'Abschnitte nummerieren
@@ -309,7 +298,6 @@ Public Class Auswertung
             'Labeli sorgt für Aufteilung der Label pro Zeile, i geht alle Abschnitte duch
             'Offset sorgt dafür, dass alle Elemente ins Panel passen, auch die Haupt-Label
             labeli = 1
-            connectedi = 1
 
             For i = 1 To 35
                 offset = 0

@@ -51,9 +51,7 @@ Partial Public Class Form1
             ' cancels.
             Auswertung.Hide()
             Dim speichern As Integer = MessageBox.Show("Achtung! Nicht gespeicherte Daten gehen verloren. " & "Wollen Sie Ihre Daten vor dem Beenden speichern??", "Beenden", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
-            ' MessageBox.Show returns a DialogResult, read here as an Integer: 6 is Yes, 7 is No
-            ' and 2 is Cancel.
-            If speichern = 6 Then 'Ja-Button wurde gedrückt
+            If speichern = vbYes Then 'Ja-Button wurde gedrückt
 
                 Dim sf_beenden As New SaveFileDialog
                 With sf_beenden
@@ -102,7 +100,7 @@ Partial Public Class Form1
                     End If
                 End If
 
-            ElseIf speichern = 7 Then 'Nein 
+            ElseIf speichern = vbNo Then 'Nein 
 
                 ' Only the No branch resets the assessment. Saving leaves the view and the data as
                 ' they are.
@@ -238,7 +236,7 @@ Partial Public Class Form1
                 Tabelle.ListBox1.Items(17) = 50
                 Tabelle.ListBox1.Items(21) = 50
                 Tabelle.ListBox1.Items(22) = 50
-            ElseIf speichern = 2 Then
+            ElseIf speichern = vbCancel Then
                 ' Cancel leaves the data and the view unchanged.
                 Exit Sub
 
@@ -364,20 +362,18 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub KategorienToolStripMenuItem_DropDownOpened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KategorienToolStripMenuItem.DropDownOpened
         If was_tun.schliessen = 1 Then
-            If was_tun.schliessen = 1 Then
 
-                Dim wndemo As Integer = MessageBox.Show("Sie starten eine neue Bewertung.", "Neue Bewertung starten." _
-                , MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MessageBox.Show("Sie starten eine neue Bewertung.", "Neue Bewertung starten." _
+            , MessageBoxButtons.OK, MessageBoxIcon.Question)
 
-                ' seite must be 0 before which_button and which_site run so that they show the
-                ' start page.
-                seite = 0
-                which_button()
-                which_site()
-                start_ansicht()
-                was_tun.schliessen = 0
+            ' seite must be 0 before which_button and which_site run so that they show the
+            ' start page.
+            seite = 0
+            which_button()
+            which_site()
+            start_ansicht()
+            was_tun.schliessen = 0
 
-            End If
         End If
     End Sub
 
