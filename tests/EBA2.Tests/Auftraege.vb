@@ -9,7 +9,7 @@ Public Class Auftraege
     Private ReadOnly freischaltdatei As String = IO.Path.Combine(SpecialDirectories.MyDocuments, "ebafreischaltung")
 
     <Test>
-    Public Sub Job01_Start_MyApplicationErzeugtForm1MitFreischaltungDarueber()
+    Public Sub Start_MyApplicationErzeugtForm1MitFreischaltungDarueber()
         Dim haupt = Starte()
         Assert.That(haupt, [Is].SameAs(Formulare.Form1))
         Assert.That(haupt.Visible, [Is].True)
@@ -17,7 +17,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job02_Freischaltung_DemoSchreibtDateiUndNaechsterStartFragtWieder()
+    Public Sub Freischaltung_DemoSchreibtDateiUndNaechsterStartFragtWieder()
         IO.File.Delete(freischaltdatei)
         Starte()
         Assert.That(IO.File.ReadAllText(freischaltdatei).Trim(), [Is].EqualTo("0"))
@@ -33,7 +33,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job03_Startauswahl_NeuOeffnenSchliessen()
+    Public Sub Startauswahl_NeuOeffnenSchliessen()
         Dim f = Starte()
         Assert.That(f.Button2.Text, [Is].EqualTo("Start"))
         Assert.That(f.eingabe_firma.Visible, [Is].True)
@@ -45,7 +45,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job04_Projektdaten_InTabelleUndAuswertungskopf()
+    Public Sub Projektdaten_InTabelleUndAuswertungskopf()
         Dim f = Starte()
         f.eingabe_firma.Text = "Muster GmbH"
         f.eingabe_abteilung.Text = "Lager"
@@ -59,7 +59,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job05_Navigation_WeiterZurueckRadMenueUndStartseite()
+    Public Sub Navigation_WeiterZurueckRadMenueUndStartseite()
         Dim f = Starte()
         f.Button2.PerformClick()
         Assert.That(f.seite, [Is].EqualTo(1))
@@ -91,7 +91,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job06_Bewertung_SchiebereglerSpeichertWertUndBalken()
+    Public Sub Bewertung_SchiebereglerSpeichertWertUndBalken()
         Dim f = Starte()
         f.Button2.PerformClick()
         f.MacTrackBar1.Value = 60
@@ -101,7 +101,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job07_Umgebungsbedingungen_AntwortGespeichertUndGefaerbt()
+    Public Sub Umgebungsbedingungen_AntwortGespeichertUndGefaerbt()
         Dim f = Starte()
         f.WeitereBelastungsfaktorenToolStripMenuItem1.PerformClick()
         f.RadioButton11.Checked = True
@@ -113,7 +113,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job08_Auswertung_ZeigtKopfUndBalkenWieBewertet()
+    Public Sub Auswertung_ZeigtKopfUndBalkenWieBewertet()
         Dim f = Starte()
         f.Button2.PerformClick()
         f.MacTrackBar1.Value = 80
@@ -128,7 +128,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job09_Neu_LoeschtBewertungAntwortenUndKopf()
+    Public Sub Neu_LoeschtBewertungAntwortenUndKopf()
         Dim f = Starte()
         f.eingabe_firma.Text = "Muster GmbH"
         f.Button2.PerformClick()
@@ -151,7 +151,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job10_Speichern_ZeigtImDemoNurDenHinweis()
+    Public Sub Speichern_ZeigtImDemoNurDenHinweis()
         Dim f = Starte()
         Antworte("OK", "OK")
         f.SpeichernToolStripMenuItem.PerformClick()
@@ -160,7 +160,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job11_Oeffnen_ZeigtImDemoNurDenHinweis()
+    Public Sub Oeffnen_ZeigtImDemoNurDenHinweis()
         Dim f = Starte()
         f.eingabe_firma.Text = "Muster GmbH"
         Antworte("OK", "OK")
@@ -171,7 +171,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job12_Drucken_ZeigtImDemoNurDenHinweis()
+    Public Sub Drucken_ZeigtImDemoNurDenHinweis()
         Dim f = Starte()
         Antworte("OK", "OK")
         f.Drucken.PerformClick()
@@ -181,7 +181,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job13_Beenden_JaOeffnetSpeicherdialogDannDemoHinweis()
+    Public Sub Beenden_JaOeffnetSpeicherdialogDannDemoHinweis()
         Dim f = Starte()
         Dim datei = IO.Path.Combine(SpecialDirectories.MyDocuments, "bewertung.eba")
         Antworte("Yes", CType(Sub(d As Form) d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = datei, Action(Of Form)), "Save", "OK")
@@ -192,7 +192,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job14_Schliessen_GrautNeinUndMerkmaleStartetNeueBewertung()
+    Public Sub Schliessen_GrautNeinUndMerkmaleStartetNeueBewertung()
         Dim f = Starte()
         f.eingabe_firma.Text = "Muster GmbH"
         f.Button2.PerformClick()
@@ -211,7 +211,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job15_Handanweisung_OeffnetAuchNachSchliessen()
+    Public Sub Handanweisung_OeffnetAuchNachSchliessen()
         Dim f = Starte()
         f.HandanweisungToolStripMenuItem.PerformClick()
         Assert.That(Formulare.Handanweisung.Visible, [Is].True)
@@ -221,7 +221,7 @@ Public Class Auftraege
     End Sub
 
     <Test>
-    Public Sub Job16_Info_ZeigtTitelVersionCopyrightAuchNachSchliessen()
+    Public Sub Info_ZeigtTitelVersionCopyrightAuchNachSchliessen()
         Dim f = Starte()
         f.InfoToolStripMenuItem.PerformClick()
         Formulare.Info.Close()
